@@ -1,0 +1,6 @@
+''' <summary>
+''' Base class Pandora.EditorForm and layout come from the designer partial.
+''' </summary>
+Public Class Combat
+
+End Class
