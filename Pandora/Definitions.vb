@@ -89,12 +89,16 @@ Public Class BitFlagBatch : Inherits Number
     End Property
 End Class
 
-''' <summary>A number that indexes a list: GetItem is the list's text for the value.</summary>
+''' <summary>
+''' A number that indexes a list: GetItem is the list's text for the value. It is not constrained: an
+''' entry past the field's range (an item from 256 on, in 8 bits) is stored by its low bits, as the game does.
+''' </summary>
 Public Class IndexBatch : Inherits Number
     Public List As ResourceBatch.Resource
     Public Sub New(offset As Integer, bit As Integer, bits As Integer, list As ResourceBatch.Resource)
         MyBase.New(offset, bit, bits)
         Me.List = list
+        Constrain = False
     End Sub
     Public Sub New(source As IndexBatch)
         Me.New(source.Offset, source.Bit, source.Bits, source.List)
