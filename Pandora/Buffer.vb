@@ -32,10 +32,13 @@ Public Class Buffer
         NativeMethods.WriteProcessMemory(Process, New IntPtr(RamAddress + offset), bytes, New IntPtr(bytes.Length), written)
     End Sub
 
-    ''' <summary>Runs a control's read action now, and again on each refresh.</summary>
-    Friend Shared Sub Bind(control As Control, action As Action)
-        ReadActions(control) = action
-        Run(action)
+    ''' <summary>Runs a control's read action (then after, when given) now, and again on each refresh.</summary>
+    Friend Shared Sub Bind(control As Control, action As Action, Optional after As Action = Nothing)
+        ReadActions(control) = Sub()
+                                   action()
+                                   If after IsNot Nothing Then after()
+                               End Sub
+        Run(ReadActions(control))
     End Sub
     Private Shared Sub Run(action As Action)
         Paused = True
@@ -73,10 +76,7 @@ Public Class Buffer
         ''' <summary>Shows a number in the box; an edit writes it. After runs after each read.</summary>
         Public Shared Sub Number(field As Pandora.Number, control As EditNumber, after As Action)
             control.Field = field
-            Bind(control, Sub()
-                              control.ReadValue()
-                              If after IsNot Nothing Then after()
-                          End Sub)
+            Bind(control, AddressOf control.ReadValue, after)
         End Sub
         ''' <summary>Shows a play time in its three boxes; an edit writes it.</summary>
         Public Shared Sub Time(field As Pandora.Time, control As EditTime, format As ReadFormatEnum)

@@ -142,10 +142,7 @@ Public Class BaseIndex : Inherits ComboBox
         End Set
     End Property
     Public Sub SetReadAction(action As Action(Of BaseIndex), after As Action)
-        Buffer.Bind(Me, Sub()
-                            action(Me)
-                            If after IsNot Nothing Then after()
-                        End Sub)
+        Buffer.Bind(Me, Sub() action(Me), after)
     End Sub
     Public Sub SetEditAction(action As Action(Of BaseIndex))
         EditAction = action

@@ -60,14 +60,18 @@ Public Class DataGridView : Inherits System.Windows.Forms.DataGridView
         If value Then RaiseEvent CheckAllClicked(Me, EventArgs.Empty) Else RaiseEvent UncheckAllClicked(Me, EventArgs.Empty)
     End Sub
 
+    ''' <summary>Sets a show mode; True when that changed it.</summary>
+    Private Shared Function Change(ByRef mode As Boolean, value As Boolean) As Boolean
+        If mode = value Then Return False
+        mode = value
+        Return True
+    End Function
     Public Property ShowAll As Boolean
         Get
             Return _showAll
         End Get
         Set(value As Boolean)
-            If value = _showAll Then Return
-            _showAll = value
-            RaiseEvent ShowAllCheckedChanged(Me, EventArgs.Empty)
+            If Change(_showAll, value) Then RaiseEvent ShowAllCheckedChanged(Me, EventArgs.Empty)
         End Set
     End Property
     Public Property ShowComplete As Boolean
@@ -75,9 +79,7 @@ Public Class DataGridView : Inherits System.Windows.Forms.DataGridView
             Return _showComplete
         End Get
         Set(value As Boolean)
-            If value = _showComplete Then Return
-            _showComplete = value
-            RaiseEvent ShowCompleteCheckedChanged(Me, EventArgs.Empty)
+            If Change(_showComplete, value) Then RaiseEvent ShowCompleteCheckedChanged(Me, EventArgs.Empty)
         End Set
     End Property
     Public Property ShowIncomplete As Boolean
@@ -85,18 +87,13 @@ Public Class DataGridView : Inherits System.Windows.Forms.DataGridView
             Return _showIncomplete
         End Get
         Set(value As Boolean)
-            If value = _showIncomplete Then Return
-            _showIncomplete = value
-            RaiseEvent ShowIncompleteCheckedChanged(Me, EventArgs.Empty)
+            If Change(_showIncomplete, value) Then RaiseEvent ShowIncompleteCheckedChanged(Me, EventArgs.Empty)
         End Set
     End Property
 
     ''' <summary>Runs action now and on each refresh of the buffer, then after.</summary>
     Public Sub SetReadAction(action As Action(Of DataGridView), after As Action)
-        Buffer.Bind(Me, Sub()
-                            action(Me)
-                            If after IsNot Nothing Then after()
-                        End Sub)
+        Buffer.Bind(Me, Sub() action(Me), after)
     End Sub
 
     Protected Overrides Sub OnCellFormatting(e As DataGridViewCellFormattingEventArgs)
