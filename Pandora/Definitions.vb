@@ -42,25 +42,27 @@ Public Class Number
 
     Public Property Value As Integer
         Get
-            Dim raw As Long = 0
-            For k As Integer = Width - 1 To 0 Step -1
-                raw = (raw << 8) Or Buffer.Data(Offset + k)
-            Next
-            Return CInt((raw >> Bit) And Mask)
+            Return CInt((Raw >> Bit) And Mask)
         End Get
         Set(value As Integer)
             If Constrain Then value = Math.Max(Min, Math.Min(Max, value))
-            Dim raw As Long = 0
-            For k As Integer = Width - 1 To 0 Step -1
-                raw = (raw << 8) Or Buffer.Data(Offset + k)
-            Next
-            raw = (raw And Not (Mask << Bit)) Or ((value And Mask) << Bit)
+            Dim packed As Long = (Raw And Not (Mask << Bit)) Or ((value And Mask) << Bit)
             Dim bytes(Width - 1) As Byte
             For k As Integer = 0 To Width - 1
-                bytes(k) = CByte((raw >> (8 * k)) And &HFF)
+                bytes(k) = CByte((packed >> (8 * k)) And &HFF)
             Next
             Buffer.SetBytes(Offset, bytes)
         End Set
+    End Property
+    ''' <summary>The bytes that the field touches, as one little-endian number.</summary>
+    Private ReadOnly Property Raw As Long
+        Get
+            Dim result As Long = 0
+            For k As Integer = Width - 1 To 0 Step -1
+                result = (result << 8) Or Buffer.Data(Offset + k)
+            Next
+            Return result
+        End Get
     End Property
     Private ReadOnly Property Mask As Long
         Get
