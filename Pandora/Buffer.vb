@@ -67,11 +67,11 @@ Public Class Buffer
         End Sub
         ''' <summary>Ticks cell 2 of each row from the bit that cells 0 and 1 name (offset and bit).</summary>
         Public Shared Sub BitField(grid As DataGridView, invert As Boolean)
-            Paused = True
-            For Each row As DataGridViewRow In grid.Rows
-                row.Cells(2).Value = New BitFlagBatch(CInt(row.Cells(0).Value), CInt(row.Cells(1).Value)).Value Xor invert
-            Next
-            Paused = False
+            Run(Sub()
+                    For Each row As DataGridViewRow In grid.Rows
+                        row.Cells(2).Value = New BitFlagBatch(CInt(row.Cells(0).Value), CInt(row.Cells(1).Value)).Value Xor invert
+                    Next
+                End Sub)
         End Sub
         ''' <summary>Shows a number in the box; an edit writes it. After runs after each read.</summary>
         Public Shared Sub Number(field As Pandora.Number, control As EditNumber, after As Action)
