@@ -12,6 +12,7 @@ Public Class Launcher
     Public Sub Start_MakesFoldersSetsTitleAndDetects()
         Run(Sub()
                 NewImage(exists:=False)
+                IO.Directory.Delete(IO.Path.Combine(Bin, "maps"), True)
                 Using main As QUATALIA.Main = StartLauncher()
                     Assert.True(IO.Directory.Exists(IO.Path.Combine(Bin, "fonts")))
                     Assert.True(IO.Directory.Exists(IO.Path.Combine(Bin, "maps")))

@@ -12,6 +12,7 @@ Public Module UI
     Private DialogError As Exception
 
     Private Function StartThread() As Control
+        IO.Directory.CreateDirectory(IO.Path.Combine(Bin, "maps")) ' the launcher makes it before an editor starts
         Dim ready As New ManualResetEvent(False)
         Dim invoker As Control = Nothing
         Dim t As New Thread(Sub()
