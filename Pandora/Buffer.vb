@@ -65,13 +65,14 @@ Public Class Buffer
             control.Field = field
             Bind(control, AddressOf control.ReadBits)
         End Sub
-        ''' <summary>Ticks cell 2 of each row from the bit that cells 0 and 1 name (offset and bit).</summary>
+        ''' <summary>Ticks cell 2 of each row from the bit that cells 0 and 1 name (offset and bit), now and on each refresh.</summary>
         Public Shared Sub BitField(grid As DataGridView, invert As Boolean)
-            Run(Sub()
-                    For Each row As DataGridViewRow In grid.Rows
-                        row.Cells(2).Value = New BitFlagBatch(CInt(row.Cells(0).Value), CInt(row.Cells(1).Value)).Value Xor invert
-                    Next
-                End Sub)
+            Bind(grid, Sub()
+                           For Each row As DataGridViewRow In grid.Rows
+                               Dim value As Boolean = New BitFlagBatch(CInt(row.Cells(0).Value), CInt(row.Cells(1).Value)).Value Xor invert
+                               If Not value.Equals(row.Cells(2).Value) Then row.Cells(2).Value = value
+                           Next
+                       End Sub)
         End Sub
         ''' <summary>Shows a number in the box; an edit writes it. After runs after each read.</summary>
         Public Shared Sub Number(field As Pandora.Number, control As EditNumber, after As Action)

@@ -81,11 +81,12 @@ Public Class Common
         Log.AddEvent("ERROR " & ex.GetType.Name & ": " & ex.Message)
     End Sub
 
-    ''' <summary>The hexadecimal ID at the start of an entry ("00FF:Name" gives 255), after prefix.</summary>
+    ''' <summary>The hexadecimal ID at the start of an entry ("00FF:Name" gives 255), after prefix; -1 when the entry has none (an empty cell).</summary>
     Public Shared Function GetID(value As Object, prefix As String) As Integer
         Dim s As String = CStr(value)
         If prefix <> "" AndAlso s.StartsWith(prefix) Then s = s.Substring(prefix.Length)
-        Return Convert.ToInt32(s.Split(":"c)(0), 16)
+        Dim id As String = s.Split(":"c)(0)
+        Return If(id = "", -1, Convert.ToInt32(id, 16))
     End Function
     ''' <summary>The text after an entry's first ":", or the entry when it has none.</summary>
     Public Shared Function Suffix(entry As String) As String

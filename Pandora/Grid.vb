@@ -45,9 +45,9 @@ Public Class DataGridView : Inherits System.Windows.Forms.DataGridView
             ContextMenuStrip = New ContextMenuStrip
             ContextMenuStrip.Items.Add("Check All", Nothing, Sub() CheckAll(True))
             ContextMenuStrip.Items.Add("Uncheck All", Nothing, Sub() CheckAll(False))
-            ContextMenuStrip.Items.Add("Show All", Nothing, Sub() ShowAll = True)
-            ContextMenuStrip.Items.Add("Show Complete", Nothing, Sub() ShowComplete = True)
-            ContextMenuStrip.Items.Add("Show Incomplete", Nothing, Sub() ShowIncomplete = True)
+            ContextMenuStrip.Items.Add("Show All", Nothing, Sub() ShowOnly(0))
+            ContextMenuStrip.Items.Add("Show Complete", Nothing, Sub() ShowOnly(1))
+            ContextMenuStrip.Items.Add("Show Incomplete", Nothing, Sub() ShowOnly(2))
         End Set
     End Property
     ''' <summary>Ticks or unticks the check box of every shown row, as if the user had.</summary>
@@ -60,6 +60,17 @@ Public Class DataGridView : Inherits System.Windows.Forms.DataGridView
         If value Then RaiseEvent CheckAllClicked(Me, EventArgs.Empty) Else RaiseEvent UncheckAllClicked(Me, EventArgs.Empty)
     End Sub
 
+    ''' <summary>Picks one show mode (0 All, 1 Complete, 2 Incomplete) as the editors' drop-downs do: all three cleared, then that one set.</summary>
+    Private Sub ShowOnly(mode As Integer)
+        ShowAll = False
+        ShowComplete = False
+        ShowIncomplete = False
+        Select Case mode
+            Case 0 : ShowAll = True
+            Case 1 : ShowComplete = True
+            Case 2 : ShowIncomplete = True
+        End Select
+    End Sub
     ''' <summary>Sets a show mode; True when that changed it.</summary>
     Private Shared Function Change(ByRef mode As Boolean, value As Boolean) As Boolean
         If mode = value Then Return False

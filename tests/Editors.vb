@@ -118,12 +118,15 @@ Public Class Editors
                         Dim shown = Function() grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.Visible).Select(Function(r) r.Index).ToArray
                         Assert.Equal({0, 7, 39}, ticked())
 
-                        grid.CurrentCell = grid(2, 1)
                         ' As a click does: the check box cell takes the new value while in edit mode.
-                        grid.BeginEdit(False)
-                        CType(grid.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
-                        grid.NotifyCurrentCellDirty(True)
-                        grid.EndEdit()
+                        Dim tick = Sub(r As Integer)
+                                       grid.CurrentCell = grid(2, r)
+                                       grid.BeginEdit(False)
+                                       CType(grid.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
+                                       grid.NotifyCurrentCellDirty(True)
+                                       grid.EndEdit()
+                                   End Sub
+                        tick(1)
                         Assert.Equal(&H83, CInt(Peek(&H1E20)))
 
                         grid.CurrentCell = grid(3, 9)
@@ -139,6 +142,14 @@ Public Class Editors
                         Assert.DoesNotContain(7, shown())
                         f.cmbShow.SelectedIndex = 0
                         Assert.Equal(40, shown().Length)
+                        ' The grid's own menu picks one mode, as the drop-down does.
+                        Dim menu = Sub(item As String) grid.ContextMenuStrip.Items.Cast(Of ToolStripItem).First(Function(i) i.Text = item).PerformClick()
+                        menu("Show Complete")
+                        Assert.Equal({0, 1, 7, 39}, shown())
+                        menu("Show Incomplete")
+                        Assert.Equal(36, shown().Length)
+                        menu("Show All")
+                        Assert.Equal(40, shown().Length)
 
                         f.cmbQuick.SelectedIndex = 0
                         Assert.Equal({&HFF, &HFF, &HFF, &HFF, &HFF}, Bytes(&H1E20, 5))
@@ -146,6 +157,12 @@ Public Class Editors
                         f.cmbQuick.SelectedIndex = 1
                         Assert.Equal({0, 0, 0, 0, 0}, Bytes(&H1E20, 5))
                         Assert.Empty(ticked())
+                        ' A bit changed in the emulator shows after a refresh, and a tick elsewhere keeps it.
+                        Poke(&H1E20, &H4)
+                        Buffer.Refresh()
+                        Assert.Equal({2}, ticked())
+                        tick(5)
+                        Assert.Equal(&H24, CInt(Peek(&H1E20)))
 
                         ' No map pictures: a double-click on an item opens nothing.
                         Assert.Null(SceneBatch.Batch)
@@ -160,6 +177,7 @@ Public Class Editors
                     Edit(Of VELVEVIA.Flags)("Flags",
                         Sub(f)
                             DoubleClick(f.dgvTreasure, 2, 0) ' not an item
+                            DoubleClick(f.dgvTreasure, 5, 0) ' an empty item cell
                             DoubleClick(f.dgvTreasure, 3, 1) ' map 0018, no picture
                             Assert.Null(preview)
                             DoubleClick(f.dgvTreasure, 3, 0)
