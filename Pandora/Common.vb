@@ -70,6 +70,8 @@ Public Class Common
     Public Class GlobalColorScheme
         Public Shared ReadOnly Back As Color = Color.FromArgb(24, 32, 48)
         Public Shared ReadOnly Fore As Color = Color.White
+        ''' <summary>The fill of boxes, lists and cells.</summary>
+        Public Shared ReadOnly Fill As Color = Color.FromArgb(32, 40, 56)
         ''' <summary>Gives a form the dark colours.</summary>
         Public Shared Sub UpdateEditorColors(form As Form)
             form.BackColor = Back

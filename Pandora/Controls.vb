@@ -40,7 +40,7 @@ Public Class TabControl : Inherits System.Windows.Forms.TabControl
         DrawMode = TabDrawMode.OwnerDrawFixed
     End Sub
     Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
-        e.Graphics.FillRectangle(New SolidBrush(If(e.Index = SelectedIndex, Color.FromArgb(32, 40, 56), Common.GlobalColorScheme.Back)), e.Bounds)
+        e.Graphics.FillRectangle(New SolidBrush(If(e.Index = SelectedIndex, Common.GlobalColorScheme.Fill, Common.GlobalColorScheme.Back)), e.Bounds)
         Common.DrawText(e.Graphics, TabPages(e.Index).Text, Common.FontTypeEnum.Standard, e.Bounds, Common.GlobalColorScheme.Fore, ContentAlignment.MiddleCenter)
     End Sub
 End Class
@@ -49,7 +49,7 @@ End Class
 Public Class TextBox : Inherits System.Windows.Forms.TextBox
     Public Property NumericOnly As Boolean
     Public Sub New()
-        BackColor = Color.FromArgb(32, 40, 56)
+        BackColor = Common.GlobalColorScheme.Fill
         ForeColor = Common.GlobalColorScheme.Fore
         BorderStyle = BorderStyle.FixedSingle
     End Sub
@@ -81,7 +81,7 @@ Public Class ComboBox : Inherits System.Windows.Forms.ComboBox
         DropDownStyle = ComboBoxStyle.DropDownList
         FlatStyle = FlatStyle.Flat
         FormattingEnabled = True
-        BackColor = Color.FromArgb(32, 40, 56)
+        BackColor = Common.GlobalColorScheme.Fill
         ForeColor = Common.GlobalColorScheme.Fore
     End Sub
     Friend Shared Function FormatText(mode As FormattingMode, item As Object) As String
@@ -108,7 +108,7 @@ Public Class CheckedListBox : Inherits System.Windows.Forms.CheckedListBox
     Public Sub New()
         CheckOnClick = True
         FormattingEnabled = True
-        BackColor = Color.FromArgb(32, 40, 56)
+        BackColor = Common.GlobalColorScheme.Fill
         ForeColor = Common.GlobalColorScheme.Fore
     End Sub
     ''' <summary>A checked list selects one item at most, so the multiple modes select one.</summary>
@@ -169,7 +169,7 @@ Public Class EventLog : Inherits ListView
         View = View.Details
         Dock = DockStyle.Fill
         FullRowSelect = True
-        BackColor = Color.FromArgb(32, 40, 56)
+        BackColor = Common.GlobalColorScheme.Fill
         ForeColor = Common.GlobalColorScheme.Fore
         Columns.Add("Time (ms)", 80)
         Columns.Add("Event", 520)

@@ -19,7 +19,7 @@ Public Class DataGridView : Inherits System.Windows.Forms.DataGridView
         EnableHeadersVisualStyles = False
         BackgroundColor = Common.GlobalColorScheme.Back
         GridColor = Color.FromArgb(48, 56, 72)
-        DefaultCellStyle.BackColor = Color.FromArgb(32, 40, 56)
+        DefaultCellStyle.BackColor = Common.GlobalColorScheme.Fill
         DefaultCellStyle.ForeColor = Common.GlobalColorScheme.Fore
         ColumnHeadersDefaultCellStyle.BackColor = Common.GlobalColorScheme.Back
         ColumnHeadersDefaultCellStyle.ForeColor = Common.GlobalColorScheme.Fore
