@@ -47,8 +47,17 @@ Public Class Launcher
     <Fact>
     Public Sub StartEditor_OpensItsMainThenDetectsAgainOnClose()
         Run(Sub()
-                NewImage("VELVEVIA")
+                ' Pandora.dll is beside the launcher but holds no Pandora.Main: the launcher says so and stays.
+                NewImage("Pandora")
                 Using main As QUATALIA.Main = StartLauncher()
+                    Dim message As String = Nothing
+                    main.Hide() ' so the message is the one form shown; a hidden button takes no PerformClick
+                    OnDialog(Of Form)(Sub(box) message = box.Text)
+                    GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.btnEmulator, {EventArgs.Empty})
+                    Assert.Equal("Editor not found for Pandora (USA)", message)
+                    main.Show()
+                    NewImage("VELVEVIA")
+                    main.AttemptLoad()
                     Dim shown As Boolean
                     OnDialog(Of VELVEVIA.Main)(Sub(editor)
                                                    shown = editor.Controls.Count = 5 AndAlso Not main.Visible
@@ -135,7 +144,8 @@ Public Class Launcher
                 Using main As QUATALIA.Main = StartLauncher()
                     Common.GetError(New InvalidOperationException("caught"))
                     OnDialog(Of QUATALIA.ErrorLog)(Sub(f)
-                                                       Assert.True(f.Controls.Contains(Common.Log))
+                                                       Assert.True(f.Controls.Contains(f.tc))
+                                                       Assert.True(f.tabLog.Controls.Contains(Common.Log))
                                                        Dim events As List(Of ListViewItem) = Common.Log.Items.Cast(Of ListViewItem).ToList
                                                        Dim init As ListViewItem = events.Last(Function(i) i.SubItems(1).Text = "CALL QUATALIA.InitMain")
                                                        Assert.True(CLng(init.SubItems(2).Text) >= 0)

@@ -224,13 +224,14 @@ Public Class Main
 
                 Log.addEvent("Initializing the main form.")
                 ' The editor's form type must be named ShortCode.Main inside the DLL.
-                LoadedForm = asm.CreateInstance(Common.LoadedNamespace & ".Main")
+                LoadedForm = Activator.CreateInstance(asm.GetType(Common.LoadedNamespace & ".Main", True))
                 Log.updateEvent()
                 pbar.Value += 1
             Catch ex As Exception
                 Common.getError(ex)
                 Log.addEvent("Failed to find assembly: " & New IO.FileInfo(editorFileName).Name)
                 MessageBox.Show(String.Format("Could not load the main assembly '{0}'.", Common.LoadedNamespace & ".Main"), String.Format("Editor not found for {0} ({1})", Common.GameInfo.FullName, Common.GameInfo.Region))
+                Exit Sub
             End Try
 
             Common.CurForm = LoadedForm
