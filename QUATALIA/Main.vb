@@ -143,12 +143,12 @@ Public Class Main
 
         cmbFont.Add("font.default.pcbios")
         cmbFont.Add("font.default.terminal")
-        common.CustomFonts = New List(Of IO.FileInfo)
+        Common.CustomFonts = New List(Of IO.FileInfo)
 
         For Each fil As IO.FileInfo In New IO.DirectoryInfo(Application.StartupPath & "\fonts\").GetFiles
             If fil.Name.StartsWith("font.") AndAlso fil.Extension = ".zip" Then
                 cmbFont.Add(fil.Name.Replace(".zip", ""))
-                common.CustomFonts.Add(fil)
+                Common.CustomFonts.Add(fil)
             End If
         Next
         ' The list was just rebuilt, so restore the saved font choice.
@@ -156,20 +156,20 @@ Public Class Main
     End Sub
     Private Sub cmbFont_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbFont.SelectedIndexChanged
         Select Case cmbFont.SelectedIndex
-            Case 0 : Common.DefaultFontType = common.FontTypeEnum.PCBIOS
-            Case 1 : Common.DefaultFontType = common.FontTypeEnum.Terminal
+            Case 0 : Common.DefaultFontType = Common.FontTypeEnum.PCBIOS
+            Case 1 : Common.DefaultFontType = Common.FontTypeEnum.Terminal
             Case Else
-                Common.DefaultFontType = common.FontTypeEnum.Custom
+                Common.DefaultFontType = Common.FontTypeEnum.Custom
                 ' Custom fonts start at index 2, after the two built-in entries, so CustomFonts
                 ' keeps the same order as the list. For example, index 3 reads CustomFonts(1).
-                Common.bmpFontCustom = New BitmapFont(IO.File.ReadAllBytes(common.CustomFonts(cmbFont.SelectedIndex - 2).FullName))
+                Common.bmpFontCustom = New BitmapFont(IO.File.ReadAllBytes(Common.CustomFonts(cmbFont.SelectedIndex - 2).FullName))
         End Select
     End Sub
     Sub GetCurrentFont()
         Select Case Common.DefaultFontType
-            Case common.FontTypeEnum.PCBIOS : cmbFont.SelectedIndex = 0
-            Case common.FontTypeEnum.Terminal : cmbFont.SelectedIndex = 1
-            Case common.FontTypeEnum.Custom
+            Case Common.FontTypeEnum.PCBIOS : cmbFont.SelectedIndex = 0
+            Case Common.FontTypeEnum.Terminal : cmbFont.SelectedIndex = 1
+            Case Common.FontTypeEnum.Custom
                 ' Custom fonts are chosen by name. If the name is not in the list, the selection
                 ' is left unchanged.
                 cmbFont.SelectedItem = Common.bmpFontCustom.Name
@@ -184,7 +184,7 @@ Public Class Main
         pbar.Text = s
         ' DoEvents runs only when the queue status call returns nonzero, so the progress text can
         ' repaint without pumping messages on every step.
-        If CInt(NativeMethods.GetQueueStatus(32)) <> 0 Then Application.DoEvents() ' Not quite DoEvents, not quite not DoEvents.
+        If NativeMethods.GetQueueStatus(32) <> 0 Then Application.DoEvents() ' Not quite DoEvents, not quite not DoEvents.
     End Sub
 
     ''' <summary>
@@ -206,7 +206,7 @@ Public Class Main
     Private Sub Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         InitMain()
     End Sub
-    Private Sub btnInformation_Click(sender As Object, e As EventArgs) Handles btnChangelog.Click
+    Private Sub btnChangelog_Click(sender As Object, e As EventArgs) Handles btnChangelog.Click
         ShowInformation()
     End Sub
     Private Sub btnEmulator_Click(sender As Object, e As EventArgs) Handles btnEmulator.Click
@@ -220,44 +220,44 @@ Public Class Main
 
             Try
                 pbar.Text = "Loading Form: " & Common.LoadedNamespace & ".Main"
-                If CInt(NativeMethods.GetQueueStatus(32)) <> 0 Then Application.DoEvents()
+                If NativeMethods.GetQueueStatus(32) <> 0 Then Application.DoEvents()
 
-                Log.addEvent("Initializing the main form.")
+                Log.AddEvent("Initializing the main form.")
                 ' The editor's form type must be named ShortCode.Main inside the DLL.
                 LoadedForm = Activator.CreateInstance(asm.GetType(Common.LoadedNamespace & ".Main", True))
-                Log.updateEvent()
+                Log.UpdateEvent()
                 pbar.Value += 1
             Catch ex As Exception
-                Common.getError(ex)
-                Log.addEvent("Failed to find assembly: " & New IO.FileInfo(editorFileName).Name)
+                Common.GetError(ex)
+                Log.AddEvent("Failed to find assembly: " & New IO.FileInfo(editorFileName).Name)
                 MessageBox.Show(String.Format("Could not load the main assembly '{0}'.", Common.LoadedNamespace & ".Main"), String.Format("Editor not found for {0} ({1})", Common.GameInfo.FullName, Common.GameInfo.Region))
                 Exit Sub
             End Try
 
             Common.CurForm = LoadedForm
 
-            Log.updateEvent()
+            Log.UpdateEvent()
 
 
             sw.Restart()
             pbar.Text = "Initializing..."
-            If CInt(NativeMethods.GetQueueStatus(32)) <> 0 Then Application.DoEvents()
-            Log.addEvent("CALL " & Common.LoadedNamespace & ".InitMain")
+            If NativeMethods.GetQueueStatus(32) <> 0 Then Application.DoEvents()
+            Log.AddEvent("CALL " & Common.LoadedNamespace & ".InitMain")
             ' InitMain and UpdateColors are optional hooks on the editor form, called only if
             ' present, and always in this order.
             If LoadedForm.GetType.GetMethod("InitMain") IsNot Nothing Then LoadedForm.GetType.GetMethod("InitMain").Invoke(LoadedForm, Nothing)
 
             pbar.Value += 1
             pbar.Text = "Coloring..."
-            If CInt(NativeMethods.GetQueueStatus(32)) <> 0 Then Application.DoEvents()
-            Log.addEvent("CALL " & Common.LoadedNamespace & ".UpdateColors")
+            If NativeMethods.GetQueueStatus(32) <> 0 Then Application.DoEvents()
+            Log.AddEvent("CALL " & Common.LoadedNamespace & ".UpdateColors")
             If LoadedForm.GetType.GetMethod("UpdateColors") IsNot Nothing Then LoadedForm.GetType.GetMethod("UpdateColors").Invoke(LoadedForm, Nothing)
-            Log.updateEvent()
+            Log.UpdateEvent()
             sw.Stop()
 
             pbar.Value = pbar.Maximum
             pbar.Text = ""
-            If CInt(NativeMethods.GetQueueStatus(32)) <> 0 Then Application.DoEvents()
+            If NativeMethods.GetQueueStatus(32) <> 0 Then Application.DoEvents()
             ' Cleared before the editor opens and set again once its dialog closes, so anything
             ' watching this flag runs only while the editor is shown.
             Common.StopThreads = False

@@ -30,9 +30,9 @@ Public Class Tutorial
     Private p1() As Panel
     Private p2() As Panel
     ''' <summary>
-    ''' Despite the name, this handles Shown, and the arrays stay Nothing until then.
+    ''' The arrays stay Nothing until the form is first shown.
     ''' </summary>
-    Private Sub Tutorial_Load(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub Tutorial_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         pb1 = New PictureBox() {pbBitField1, pbBitFlag1, pbCustomText1, pbIndex1, pbNumber1, pbPlainText1, pbTime1}
         pb2 = New PictureBox() {pbBitField2, pbBitFlag2, pbCustomText2, pbIndex2, pbNumber2, pbPlainText2, pbTime2}
         p1 = New Panel() {pBitField1, pBitFlag1, pCustomText1, pIndex1, pNumber1, pPlainText1, pTime1}
