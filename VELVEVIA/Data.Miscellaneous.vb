@@ -3,7 +3,7 @@ Imports Pandora
 Partial Public Structure Data
     Partial Public Structure Miscellaneous
         Partial Public Structure Offsets
-            Public Shared Time As Time = New Time(539, CType(2, ReadFormatEnum))
+            Public Shared Time As Time = New Time(539, ReadFormatEnum.VELVEVIA_Time)
             ''' <summary>
             ''' Gil sits at 6240 to 6242 and Steps at 6246 to 6248, each 24 bits wide with a 9999999
             ''' cap. LearnedMagic begins right after, at 6249.
