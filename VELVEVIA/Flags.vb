@@ -2,7 +2,7 @@ Imports Pandora
 
 Public Class Flags
 #Region "Declarations"
-    Private temp() As String
+    Private fields() As String
     ''' <summary>
     ''' Reused for every row built in Init. Dispose releases the last one.
     ''' </summary>
@@ -26,21 +26,21 @@ Public Class Flags
         ' become X and Y. For example, "1A:3:..." gives offset 26 and bit 3.
         For a As Integer = 1 To Data.Flags.Strings.Treasures.Count - 1
             If Not Data.Flags.Strings.Treasures(a, False).StartsWith(":") Then
-                temp = Split(Data.Flags.Strings.Treasures(a, False), ":")
+                fields = Split(Data.Flags.Strings.Treasures(a, False), ":")
                 row = New DataGridViewRow
                 With row
                     .CreateCells(dgvTreasure)
-                    .Cells(0).Value = Convert.ToInt32(temp(0), 16)
-                    .Cells(1).Value = CInt(temp(1))
+                    .Cells(0).Value = Convert.ToInt32(fields(0), 16)
+                    .Cells(1).Value = CInt(fields(1))
                     .Cells(2).ReadOnly = False
-                    .Cells(3).Value = temp(2)
-                    .Cells(5).Value = temp(4)
-                    .Cells(7).Value = temp(6)
-                    .Cells(4).Value = temp(3)
-                    .Cells(6).Value = temp(5)
-                    .Cells(8).Value = temp(7)
-                    .Cells(9).Value = temp(9)
-                    .Cells(10).Value = temp(10)
+                    .Cells(3).Value = fields(2)
+                    .Cells(5).Value = fields(4)
+                    .Cells(7).Value = fields(6)
+                    .Cells(4).Value = fields(3)
+                    .Cells(6).Value = fields(5)
+                    .Cells(8).Value = fields(7)
+                    .Cells(9).Value = fields(9)
+                    .Cells(10).Value = fields(10)
                 End With
                 dgvTreasure.Rows.Add(row)
             End If
@@ -170,14 +170,14 @@ Public Class Flags
 
     Private Sub dgvTreasure_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
         Handles dgvTreasure.SelectionChanged
-        Dim itemName As String
+        Dim bit As String
         Dim offset As Integer
         With dgvTreasure.CurrentRow
             offset = CInt(.Cells(0).Value)
-            itemName = CStr(.Cells(1).Value)
-            ' Only arguments 1 and 2 appear in the text, and the second value is the Bit cell.
+            bit = CStr(.Cells(1).Value)
+            ' Only arguments 1 and 2 appear in the text.
             ' Offset 26 with bit 3 reads "Data: 02001A, 3".
-            lInfo.Text = String.Format("Data: 0200{1}, {2}", Pandora.Common.NewLine, Convert.ToString(offset, 16).ToUpper, itemName)
+            lInfo.Text = String.Format("Data: 0200{1}, {2}", Pandora.Common.NewLine, Convert.ToString(offset, 16).ToUpper, bit)
         End With
     End Sub
 

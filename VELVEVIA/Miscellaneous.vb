@@ -35,10 +35,10 @@ Public Class Miscellaneous : Inherits Pandora.EditorForm
             ' Each lambda keeps its own slot number for this pass, so box 2 reads and writes slot
             ' 2.
             Dim slot_index As Integer = index
-            Me.cmbParty1(index).SetReadAction(Sub(pb As Pandora.BaseIndex)
+            Me.cmbParty1(index).SetReadAction(Sub(cmb As Pandora.BaseIndex)
                                                   ' Fills the box's list with the 16 character names
                                                   ' read from the save.
-                                                  pb.GetDynamicTable(Data.Character.Offsets.Stats.Name, 16, True)
+                                                  cmb.GetDynamicTable(Data.Character.Offsets.Stats.Name, 16, True)
 
                                                   For index2 As Integer = 0 To 15
                                                       ' Character indexes 0 to 15 match the 16 names
@@ -51,11 +51,11 @@ Public Class Miscellaneous : Inherits Pandora.EditorForm
                                                       ' keeps going, so a later character in this group
                                                       ' and slot still wins.
                                                       If group_id = Nothing Then
-                                                          pb.SelectedIndex = -1
-                                                          pb.Text = pb.Table(-1, True)
+                                                          cmb.SelectedIndex = -1
+                                                          cmb.Text = cmb.Table(-1, True)
                                                       ElseIf group_id = 1 AndAlso slot_id = slot_index Then
-                                                          pb.SelectedIndex = index2
-                                                          pb.Text = pb.Table(index2, True)
+                                                          cmb.SelectedIndex = index2
+                                                          cmb.Text = cmb.Table(index2, True)
                                                           ' The first character found in this group and slot
                                                           ' is shown, and the rest are not checked.
                                                           Exit Sub
@@ -90,18 +90,18 @@ Public Class Miscellaneous : Inherits Pandora.EditorForm
         ' Same as group one, for group 2.
         For index As Integer = 0 To 3
             Dim slot_index As Integer = index
-            Me.cmbParty2(index).SetReadAction(Sub(pb As Pandora.BaseIndex)
-                                                  pb.GetDynamicTable(Data.Character.Offsets.Stats.Name, 16, True)
+            Me.cmbParty2(index).SetReadAction(Sub(cmb As Pandora.BaseIndex)
+                                                  cmb.GetDynamicTable(Data.Character.Offsets.Stats.Name, 16, True)
 
                                                   For index2 As Integer = 0 To 15
                                                       Dim group_id As Integer = Data.Miscellaneous.Offsets.Party.GroupID(index2, 0).Value
                                                       Dim slot_id As Integer = Data.Miscellaneous.Offsets.Party.SlotID(index2, 0).Value
                                                       If group_id = Nothing Then
-                                                          pb.SelectedIndex = -1
-                                                          pb.Text = pb.Table(-1, True)
+                                                          cmb.SelectedIndex = -1
+                                                          cmb.Text = cmb.Table(-1, True)
                                                       ElseIf group_id = 2 AndAlso slot_id = slot_index Then
-                                                          pb.SelectedIndex = index2
-                                                          pb.Text = pb.Table(index2, True)
+                                                          cmb.SelectedIndex = index2
+                                                          cmb.Text = cmb.Table(index2, True)
                                                           Exit Sub
                                                       End If
                                                   Next
@@ -123,18 +123,18 @@ Public Class Miscellaneous : Inherits Pandora.EditorForm
         ' Same as group one, for group 3.
         For index As Integer = 0 To 3
             Dim slot_index As Integer = index
-            Me.cmbParty3(index).SetReadAction(Sub(pb As Pandora.BaseIndex)
-                                                  pb.GetDynamicTable(Data.Character.Offsets.Stats.Name, 16, True)
+            Me.cmbParty3(index).SetReadAction(Sub(cmb As Pandora.BaseIndex)
+                                                  cmb.GetDynamicTable(Data.Character.Offsets.Stats.Name, 16, True)
 
                                                   For index2 As Integer = 0 To 15
                                                       Dim group_id As Integer = Data.Miscellaneous.Offsets.Party.GroupID(index2, 0).Value
                                                       Dim slot_id As Integer = Data.Miscellaneous.Offsets.Party.SlotID(index2, 0).Value
                                                       If group_id = Nothing Then
-                                                          pb.SelectedIndex = -1
-                                                          pb.Text = pb.Table(-1, True)
+                                                          cmb.SelectedIndex = -1
+                                                          cmb.Text = cmb.Table(-1, True)
                                                       ElseIf group_id = 3 AndAlso slot_id = slot_index Then
-                                                          pb.SelectedIndex = index2
-                                                          pb.Text = pb.Table(index2, True)
+                                                          cmb.SelectedIndex = index2
+                                                          cmb.Text = cmb.Table(index2, True)
                                                           Exit Sub
                                                       End If
                                                   Next
